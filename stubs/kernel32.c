@@ -2,8 +2,8 @@
    C_ShortINI.vb declares: GetPrivateProfileStringA and WritePrivateProfileStringA.
    Built as libkernel32.so beside Sums.exe, where Mono finds it for Lib "kernel32".
    Files are plain text: [section] lines, each followed by its key=value lines.
-   Section and key names match without regard to case; backslashes in file names
-   are read as slashes. */
+   Section and key names match without regard to case or surrounding blanks;
+   backslashes in file names are read as slashes. */
 #include <ctype.h>
 #include <stdio.h>
 #include <stdlib.h>
@@ -14,7 +14,7 @@ typedef struct { char **line; int count; } Lines;
 
 static char *unix_path(const char *name)
 {
-    char *path = strdup(name), *c;
+    char *path = strdup(name ? name : ""), *c;
     for (c = path; *c; c++)
         if (*c == '\\') *c = '/';
     return path;
@@ -104,12 +104,16 @@ static int section_end(Lines *l, int header)
 static int find_key(Lines *l, int header, const char *key)
 {
     int i, end = section_end(l, header);
+    size_t length;
+    while (*key == ' ' || *key == '\t') key++;
+    length = strlen(key);
+    while (length && (key[length - 1] == ' ' || key[length - 1] == '\t')) length--;
     for (i = header + 1; i < end; i++) {
         const char *name = l->line[i], *eq = strchr(name, '=');
         if (!eq) continue;
         while (*name == ' ' || *name == '\t') name++;
         while (eq > name && (eq[-1] == ' ' || eq[-1] == '\t')) eq--;
-        if ((size_t)(eq - name) == strlen(key) && strncasecmp(name, key, eq - name) == 0)
+        if ((size_t)(eq - name) == length && strncasecmp(name, key, length) == 0)
             return i;
     }
     return -1;
