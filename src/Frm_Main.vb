@@ -95,8 +95,8 @@ Public Class Frm_Main
      '-----------------------------------------------------------------------------------------------
 
     Public Sub Next_Minus()
-        Dim N1 As Short = 1 : Dim N2 As Short = CShort(Plus1) : Dim N3 As Short = C_Random(N1, N2)
-        Plus1 = CUShort(N2) : Num1 = CUShort(N3)
+        Dim N1 As Short = 1 : Dim N2 As Short = CShort(Minus1) : Dim N3 As Short = C_Random(N1, N2)
+        Minus1 = CUShort(N2) : Num1 = CUShort(N3)
         MathSign = " -"
         ' Num1 is the upper bound for the second number, so the difference is not negative.
         N1 = 1 : N2 = CShort(Num1) : Dim N As Short = C_Random(N1, N2)
@@ -156,8 +156,6 @@ Public Class Frm_Main
         ' Val returns 0 for empty or non-numeric text.
         ActualAnswer = CUShort(Val(Txt_Answer.Text))
 
-        NoOfTries += CShort(1)
-
         Select Case ActualAnswer
 
             ' RequiredAnswer is never 0, so the Case 0 branch below only catches blank or
@@ -188,6 +186,7 @@ Public Class Frm_Main
                 Star(-1)
         End Select
 
+        NoOfTries += CShort(1)
         ' Must run before Next_Sum, which overwrites the question and answer box.
         Lab_QuestionOld.Text = Lab_Question.Text
         Lab_AnswerOld.Text = Txt_Answer.Text
