@@ -7,15 +7,26 @@
 ''' </summary>
 Public MustInherit Class IniFolderTest
     Implements IDisposable
+    Private ReadOnly Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "SumsTest" & Guid.NewGuid().ToString("N"))
 
     Protected Sub New()
         MsgBoxTitle = "Sums"
-        MyINIfolder = IO.Path.Combine(IO.Path.GetTempPath(), "SumsTest" & Guid.NewGuid().ToString("N")) & "\"
-        My.Computer.FileSystem.CreateDirectory(MyINIfolder)
+        My.Computer.FileSystem.CreateDirectory(Folder)
+        MyINIfolder = Folder & "\"
         INI_File = MyINIfolder & "Sums.ini"
+        UserName = Nobody
+        User.AdminModeOff()
+        User.Initialise(New Form)
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        My.Computer.FileSystem.DeleteDirectory(MyINIfolder, FileIO.DeleteDirectoryOption.DeleteAllContents)
+    ''' <summary>Adds a user with a password, as the Users screen's Add does.</summary>
+    Protected Shared Sub AddUser(ByVal Name As String, ByVal Password As String)
+        Reply(Type(Password))
+        Assert.True(User.NewPass(Name))
+        User.UserAdd(Name)
+    End Sub
+
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        My.Computer.FileSystem.DeleteDirectory(Folder, FileIO.DeleteDirectoryOption.DeleteAllContents)
     End Sub
 End Class
