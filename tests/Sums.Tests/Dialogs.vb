@@ -10,8 +10,10 @@ Friend Module Dialogs
     ''' <summary>The text of each message box answered, in turn.</summary>
     Friend ReadOnly Messages As New List(Of String)
 
+    ''' <summary>Sets the replies to the next modal windows, in turn, in place of any left over.</summary>
     Friend Sub Reply(ParamArray Actions() As Action(Of Form))
         Messages.Clear()
+        Replies.Clear()
         For Each Action As Action(Of Form) In Actions
             Replies.Enqueue(Action)
         Next
@@ -39,10 +41,10 @@ Friend Module Dialogs
                End Sub
     End Function
 
-    ''' <summary>Types Text into the window's text box and presses OK; Nothing presses its Exit or Cancel.</summary>
+    ''' <summary>Types Text into the window's text box and presses OK; Nothing presses Cancel.</summary>
     Friend Function Type(ByVal Text As String) As Action(Of Form)
         Return Sub(Window)
-                   If Text Is Nothing Then Window.Close() : Exit Sub
+                   If Text Is Nothing Then Click(FindButton(Window, "Cancel")) : Exit Sub
                    FindControl(Of TextBox)(Window).Text = Text
                    Click(FindButton(Window, "OK"))
                End Sub
