@@ -61,6 +61,8 @@ Partial Public Class Frm_Admin
     ''' </summary>
     Public Sub Build_Options()
 
+        User.UserInfoGet()
+
         Spin_Plus1.Value = Plus1
         Spin_Plus2.Value = Plus2
 
