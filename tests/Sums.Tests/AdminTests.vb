@@ -151,13 +151,9 @@ Public Class AdminTests
     <Fact>
     Public Sub EditUsersOpensTheUsersScreen()
         Open()
-        Dim Shown As Form = Nothing
-        Reply(Sub(Window)
-                  Shown = Window
-                  Window.Close()
-              End Sub)
+        Reply(CloseIt())
         Click(Admin.But_EditUsers)
-        Assert.IsType(Of Frm_Users)(Shown)
+        Assert.IsType(Of Frm_Users)(LastClosed)
     End Sub
 
     <Fact>

@@ -50,6 +50,17 @@ Friend Module Dialogs
                End Sub
     End Function
 
+    ''' <summary>The window that the last CloseIt reply closed.</summary>
+    Friend LastClosed As Form
+
+    ''' <summary>Closes the window and keeps it in LastClosed.</summary>
+    Friend Function CloseIt() As Action(Of Form)
+        Return Sub(Window)
+                   LastClosed = Window
+                   Window.Close()
+               End Sub
+    End Function
+
     ''' <summary>Clicks a control, as a user's click on it does.</summary>
     Friend Sub Click(ByVal Target As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {EventArgs.Empty})

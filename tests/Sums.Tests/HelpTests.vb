@@ -23,13 +23,9 @@ Public Class HelpTests
     End Sub
 
     Private Shared Function ShowHelp(ByVal Button As Control) As Frm_Help
-        Dim Shown As Frm_Help = Nothing
-        Reply(Sub(Window)
-                  Shown = CType(Window, Frm_Help)
-                  Window.Close()
-              End Sub)
+        Reply(CloseIt())
         Click(Button)
-        Return Shown
+        Return CType(LastClosed, Frm_Help)
     End Function
 
     <Fact>

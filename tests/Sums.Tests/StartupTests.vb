@@ -50,26 +50,18 @@ Public Class StartupTests
 
     <Fact>
     Public Sub YesWarnsNobodyThenOpensTheQuiz()
-        Dim Quiz As Form = Nothing
-        Reply(Press("OK"), Sub(Window)
-                               Quiz = Window
-                               Window.Close()
-                           End Sub)
+        Reply(Press("OK"), CloseIt())
         Click(My.Forms.Frm_Startup.But_UserYes)
         Assert.StartsWith("User name is set to 'Nobody'.", Messages(0))
-        Assert.IsType(Of Frm_Main)(Quiz)
+        Assert.IsType(Of Frm_Main)(LastClosed)
     End Sub
 
     <Fact>
     Public Sub YesAsksAUserForThePassword()
         AddUser("Ann", "secret")
-        Dim Quiz As Form = Nothing
-        Reply(Type("secret"), Sub(Window)
-                                  Quiz = Window
-                                  Window.Close()
-                              End Sub)
+        Reply(Type("secret"), CloseIt())
         Click(My.Forms.Frm_Startup.But_UserYes)
-        Assert.Equal("Sums for Ann", Quiz.Text)
+        Assert.Equal("Sums for Ann", LastClosed.Text)
         ' A wrong password keeps the quiz closed.
         Reply(Type("wrong"), Press("OK"))
         Click(My.Forms.Frm_Startup.But_UserYes)
@@ -92,13 +84,9 @@ Public Class StartupTests
 
     <Fact>
     Public Sub OptionsAndHistoryOpensItsScreen()
-        Dim Shown As Form = Nothing
-        Reply(Sub(Window)
-                  Shown = Window
-                  Window.Close()
-              End Sub)
+        Reply(CloseIt())
         Click(My.Forms.Frm_Startup.But_Options_n_History)
-        Assert.Equal("Sums: Options and History for Nobody", Shown.Text)
+        Assert.Equal("Sums: Options and History for Nobody", LastClosed.Text)
     End Sub
 
     <Fact>
