@@ -2,13 +2,24 @@ Public Class StartupTests
     Inherits IniFolderTest
 
     ' Load makes the settings folder beside the running program (here the test runner), as the
-    ' program does; a folder that this test made is removed again.
+    ' program does: a folder already there is set aside and put back afterwards.
     Private ReadOnly RealFolder As String = Mid(Application.StartupPath, 1, 3) & "Zenvodor.INI"
-    Private ReadOnly MadeFolder As Boolean = Not My.Computer.FileSystem.DirectoryExists(RealFolder)
+    Private ReadOnly SetAside As String = IO.Path.Combine(IO.Path.GetTempPath(), "SumsSetAside" & Guid.NewGuid().ToString("N"))
+
+    Public Sub New()
+        If My.Computer.FileSystem.DirectoryExists(RealFolder) Then
+            My.Computer.FileSystem.CopyDirectory(RealFolder, SetAside)
+            My.Computer.FileSystem.DeleteDirectory(RealFolder, FileIO.DeleteDirectoryOption.DeleteAllContents)
+        End If
+    End Sub
 
     Public Overrides Sub Dispose()
-        If MadeFolder AndAlso My.Computer.FileSystem.DirectoryExists(RealFolder) Then _
+        If My.Computer.FileSystem.DirectoryExists(RealFolder) Then _
             My.Computer.FileSystem.DeleteDirectory(RealFolder, FileIO.DeleteDirectoryOption.DeleteAllContents)
+        If My.Computer.FileSystem.DirectoryExists(SetAside) Then
+            My.Computer.FileSystem.CopyDirectory(SetAside, RealFolder)
+            My.Computer.FileSystem.DeleteDirectory(SetAside, FileIO.DeleteDirectoryOption.DeleteAllContents)
+        End If
         MyBase.Dispose()
     End Sub
 
