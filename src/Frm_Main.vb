@@ -6,7 +6,7 @@ Public Class Frm_Main
     Dim NoOfTicks As Short = 0
     Dim Correct As Short
     ''' <summary>
-    ''' One row per question type 1 to 6 (row 0 unused), each holding up to 10 recently solved
+    ''' One row per question type 1 to 6 (row 0 unused), each holding up to 9 recently solved
     ''' question texts that Next_Sum will not ask again.
     ''' </summary>
     Dim CorrectQList(6, 9) As String
@@ -165,15 +165,15 @@ Public Class Frm_Main
                 Pic_TickCross.Image = My.Resources.GreenTick
                 Sound("yes")
                 HistYesNo = "  Correct"
-                For Q_ForCount As Short = 0 To 9
+                For Q_ForCount As Short = 0 To 8
                     If CorrectQList(Q_Type, Q_ForCount) = "" Then
                         CorrectQList(Q_Type, Q_ForCount) = Lab_Question.Text
                         ' Skips the reset below when a free slot was found.
                         Exit Select
                     End If
                 Next Q_ForCount
-                ' Reached only when all 10 slots are full: the list restarts holding just this
-                ' question.
+                ' Reached when this question would fill the 10th slot: the list restarts holding
+                ' just this question, so a type with only 10 questions always has one left to ask.
                 CorrectQList(Q_Type, 0) = Lab_Question.Text
                 For Q_ClearCount As Short = 1 To 9
                     CorrectQList(Q_Type, Q_ClearCount) = ""
