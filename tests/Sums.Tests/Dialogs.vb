@@ -37,16 +37,16 @@ Friend Module Dialogs
         Return Sub(Window)
                    Dim Field = Window.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                    If Field IsNot Nothing Then Messages.Add(CStr(Field.GetValue(Window)))
-                   Click(FindButton(Window, Name))
+                   Click(FindControl(Of Button)(Window, Name))
                End Sub
     End Function
 
     ''' <summary>Types Text into the window's text box and presses OK; Nothing presses Cancel.</summary>
     Friend Function Type(ByVal Text As String) As Action(Of Form)
         Return Sub(Window)
-                   If Text Is Nothing Then Click(FindButton(Window, "Cancel")) : Exit Sub
+                   If Text Is Nothing Then Click(FindControl(Of Button)(Window, "Cancel")) : Exit Sub
                    FindControl(Of TextBox)(Window).Text = Text
-                   Click(FindButton(Window, "OK"))
+                   Click(FindControl(Of Button)(Window, "OK"))
                End Sub
     End Function
 
@@ -71,19 +71,11 @@ Friend Module Dialogs
         GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Box, {New KeyPressEventArgs(ControlChars.Cr)})
     End Sub
 
-    Private Function FindButton(ByVal Parent As Control, ByVal Name As String) As Button
+    ''' <summary>The first control of type T, with the text Name (without its access key) if given.</summary>
+    Private Function FindControl(Of T As Control)(ByVal Parent As Control, Optional ByVal Name As String = Nothing) As T
         For Each Child As Control In Parent.Controls
-            If TypeOf Child Is Button AndAlso Child.Text.Replace("&", "") = Name Then Return CType(Child, Button)
-            Dim Inner As Button = FindButton(Child, Name)
-            If Inner IsNot Nothing Then Return Inner
-        Next
-        Return Nothing
-    End Function
-
-    Private Function FindControl(Of T As Control)(ByVal Parent As Control) As T
-        For Each Child As Control In Parent.Controls
-            If TypeOf Child Is T Then Return CType(Child, T)
-            Dim Inner As T = FindControl(Of T)(Child)
+            If TypeOf Child Is T AndAlso (Name Is Nothing OrElse Child.Text.Replace("&", "") = Name) Then Return CType(Child, T)
+            Dim Inner As T = FindControl(Of T)(Child, Name)
             If Inner IsNot Nothing Then Return Inner
         Next
         Return Nothing
