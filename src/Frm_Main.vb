@@ -154,7 +154,7 @@ Public Class Frm_Main
         Pan_Correct.Visible = False
 
         ' Val returns 0 for empty or non-numeric text.
-        ActualAnswer = CUShort(Val(Txt_Answer.Text))
+        ActualAnswer = Val(Txt_Answer.Text)
 
         Select Case ActualAnswer
 

@@ -17,7 +17,7 @@ Module PublicVariables
     ''' UInt16 holds 0 to 65535 only, so no answer can be negative.
     ''' </summary>
     Public RequiredAnswer As UInt16         'Answer we are hoping to get
-    Public ActualAnswer As UInt16           'Answer that the user actually gave.
+    Public ActualAnswer As Double           'Answer that the user actually gave, as typed: any size or sign.
     Public Num1, Num2 As UInt16             'Actually displayed name 1 and name 2 when processing, might not be in order we want
     Public YesNo As String                  'This is the answer "tick" or "cross" when the user gets the right answer
     Public MathSign As String               'The sign being used + - etc

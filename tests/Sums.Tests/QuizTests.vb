@@ -117,7 +117,8 @@ Public Class QuizTests
             Answer(Quiz, Wrong)
             Assert.Equal(Color.LightSalmon, Quiz.Pan_Previous.BackColor)
             Assert.False(Quiz.TimerStar.Enabled)
-            Answer(Quiz, Wrong)
+            ' A negative answer is only wrong.
+            Answer(Quiz, "-" & Right)
             Assert.Equal(Question, Quiz.Lab_Question.Text)
             Assert.False(Quiz.Pan_Correct.Visible)
             Answer(Quiz, Wrong)
