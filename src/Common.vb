@@ -333,6 +333,11 @@ Module Common
                         Exit For
                     End If
                 Next I
+                ' With no space to split at, the line is cut at MaxWidth.
+                If I = 0 Then
+                    ListBox.Items.Add(Mid(Line, 1, MaxWidth))
+                    Line = Mid(Line, MaxWidth + 1)
+                End If
             End While
 
             If Len(Line) > 0 Then ListBox.Items.Add(Line)    'will not add trailing blank lines

@@ -20,6 +20,11 @@ Public Class HelpTests
             Dim SourceLines As Integer = Text.Split(CChar(vbCr)).Length - 2
             Assert.True(Box.Items.Count > SourceLines + Blank, Section)
         Next
+        ' A word longer than the width is cut.
+        Dim Narrow As New ListBox
+        InfoID = "[About]"
+        EndsInTime(Sub() C_ShowInfo(Narrow, 3), "A word longer than the width was never cut")
+        Assert.Equal({"Sum", "s ", "Vsn", "2.5"}, Narrow.Items.Cast(Of String).Take(4))
     End Sub
 
     Private Shared Function ShowHelp(ByVal Button As Control) As Frm_Help

@@ -72,21 +72,17 @@ Public Class QuizTests
     Public Sub ZeroAnswersAndTheSolvedSinceTheListRestartedAreDrawnAgain()
         ' Subtract up to 5 has ten questions whose answer is not zero: after nine are solved,
         ' only the tenth is left, and solving it restarts the list with just that question.
-        Dim TestThread As Threading.Thread = Threading.Thread.CurrentThread
-        Using Quiz As Frm_Main = OpenQuiz(Q_Minus), Watchdog As New Threading.Timer(Sub() TestThread.Abort(), Nothing, 10000, Threading.Timeout.Infinite)
-            Try
-                Dim Solved As New List(Of String)
-                For I As Integer = 1 To 12
-                    Assert.NotEqual(0, CInt(RequiredAnswer))
-                    Assert.DoesNotContain(Quiz.Lab_Question.Text, Solved)
-                    Solved.Add(Quiz.Lab_Question.Text)
-                    If I = 10 Then Solved.RemoveRange(0, 9)
-                    Answer(Quiz, CStr(RequiredAnswer))
-                Next
-            Catch Frozen As Threading.ThreadAbortException
-                Threading.Thread.ResetAbort()
-                Assert.Fail("No question was left to ask")
-            End Try
+        Using Quiz As Frm_Main = OpenQuiz(Q_Minus)
+            EndsInTime(Sub()
+                           Dim Solved As New List(Of String)
+                           For I As Integer = 1 To 12
+                               Assert.NotEqual(0, CInt(RequiredAnswer))
+                               Assert.DoesNotContain(Quiz.Lab_Question.Text, Solved)
+                               Solved.Add(Quiz.Lab_Question.Text)
+                               If I = 10 Then Solved.RemoveRange(0, 9)
+                               Answer(Quiz, CStr(RequiredAnswer))
+                           Next
+                       End Sub, "No question was left to ask")
         End Using
     End Sub
 

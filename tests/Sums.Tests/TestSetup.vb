@@ -26,6 +26,19 @@ Public MustInherit Class IniFolderTest
         User.UserAdd(Name)
     End Sub
 
+    ''' <summary>Runs Action, and fails with Message when it has not ended after ten seconds.</summary>
+    Protected Shared Sub EndsInTime(ByVal Action As Action, ByVal Message As String)
+        Dim TestThread As Threading.Thread = Threading.Thread.CurrentThread
+        Using Watchdog As New Threading.Timer(Sub() TestThread.Abort(), Nothing, 10000, Threading.Timeout.Infinite)
+            Try
+                Action()
+            Catch Frozen As Threading.ThreadAbortException
+                Threading.Thread.ResetAbort()
+                Assert.Fail(Message)
+            End Try
+        End Using
+    End Sub
+
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
         My.Computer.FileSystem.DeleteDirectory(Folder, FileIO.DeleteDirectoryOption.DeleteAllContents)
     End Sub
