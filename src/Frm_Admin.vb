@@ -337,6 +337,10 @@ Partial Public Class Frm_Admin
 
     Private Sub But_KillHist_Click(ByVal sender As Object, ByVal e As EventArgs) Handles But_KillHist.Click
 
+        ' Set first: the close that the button's Cancel result asks for is refused whatever is
+        ' entered.
+        StopClose = True
+
         ' Cancel or non-numeric input gives 0 through Val, which removes nothing.
         SessionNo = Val(InputBox("Enter history Session number to be removed", "Admin", "0"))
         If SessionNo = 0 Then Exit Sub
@@ -344,8 +348,6 @@ Partial Public Class Frm_Admin
         History_Session_Zap(SessionNo)
 
         Build_History()
-
-        StopClose = True
 
     End Sub
 

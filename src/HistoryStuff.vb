@@ -55,7 +55,7 @@ Module HistoryStuff
     End Sub
     'Delete one complete session
     Public Sub History_Session_Zap(ByVal SessionNo As Short)
-        C_INIputgetFSK("put", H_INI, H_Sect, "¬", "¬")
+        C_INIputgetFSK("put", H_INI, "Session" & Str(SessionNo), "¬", "¬")
     End Sub
     'Sub to read a line with KEY, and checks if this is a "Session"
     Public Function History_Get(ByVal Key As Short) As String

@@ -126,17 +126,25 @@ Public Class AdminTests
     Public Sub AdminRemovesAHistorySession()
         Open()
         LogOn()
-        Reply(Type("1"))
-        Click(Admin.But_KillHist)
-        Assert.Equal({"*** Session 2", "  1: Multiply"}, History())
-        Reply(Type(Nothing))
-        Click(Admin.But_KillHist)
-        Assert.Equal(2, Admin.Lst_Hist.Items.Count)
+        ' After each click the screen refuses the close that the button's Cancel result asks for,
+        ' whether a session was removed or not.
+        For Each Entry As String In {"1", Nothing}
+            Reply(Type(Entry))
+            Click(Admin.But_KillHist)
+            Admin.Close()
+            Assert.True(Admin.Visible And User.AdminMode)
+            Assert.Equal({"*** Session 2", "  1: Multiply"}, History())
+        Next
     End Sub
 
     <Fact>
     Public Sub HistorySessionsAreNumberedUntilTheHistoryIsRemoved()
         Assert.Equal(2, CInt(Get_SessionNo()))
+        ' The session asked for is removed, not the current one.
+        History_Session_Zap(1)
+        Assert.StartsWith("*** Session 2 on ", History_Get(1))
+        SessionNo = 1
+        Assert.Equal("", History_Get(1))
         History_FullZap()
         Assert.Equal(0, CInt(Get_SessionNo()))
         Q_Number = 1 : History_Put()
