@@ -12,10 +12,10 @@ Module HistoryStuff
         ' Nothing is logged, and the session number is not advanced, when there is no user.
         If User.UserNone Then Exit Sub
         'Deal with the question itself
-        HistAnswer = StrFixed_Rjustified(Str(ActualAnswer), 3)      'The answer given
+        HistAnswer = StrFixed_Rjustified(Str(ActualAnswer), 4)      'The answer given
         Hist_Q_Type = Q_Names(Q_Type)                               'Add the type of question
-        HistQuestion = StrFixed_Rjustified(Str(Num1), 3) & MathSign & StrFixed_Rjustified(Str(Num2), 3)
-        HistQnumber = StrFixed_Rjustified(Str(Q_Number), 2) & ": "
+        HistQuestion = StrFixed_Rjustified(Str(Num1), 4) & MathSign & StrFixed_Rjustified(Str(Num2), 4)
+        HistQnumber = StrFixed_Rjustified(Str(Q_Number), 3) & ": "
         'If this is the first real question total of the session, increase session number and start new date
         If Q_Number = 1 Then
             ' The session number must be advanced before the header is written, because H_Sect

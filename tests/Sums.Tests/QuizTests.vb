@@ -99,6 +99,8 @@ Public Class QuizTests
             SessionNo = 1
             Assert.StartsWith("*** Session 1 on ", History_Get(1))
             Assert.EndsWith(" " & Quiz.Lab_AnswerOld.Text & "  Correct", History_Get(2))
+            ' The history's columns are as wide as asked.
+            Assert.Equal(" 12", StrFixed_Rjustified(Str(12), 3))
         End Using
     End Sub
 
