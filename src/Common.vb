@@ -38,7 +38,7 @@ Module Common
     '******************************************************************** 
     Public UserName As String
 
-    Public Userscore, Level As Short
+    Public Userscore As Integer, Level As Short
 
     Public User As New UserClass
 

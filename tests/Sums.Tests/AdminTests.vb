@@ -50,7 +50,12 @@ Public Class AdminTests
 
     <Fact>
     Public Sub ShowsTheUsersOptionsAndWholeHistory()
+        ' A score past 32767 is added, and read back with the options.
+        Userscore = 32767
+        Assert.Equal(Format(32768, "#,##0"), User_ScoreAdd(1))
+        C_INIputSK("Ann", "Score", "32768")
         Open()
+        Assert.Equal(32768, Userscore)
         Assert.Equal("Options and History for Ann", Admin.Lab_User.Text)
         Assert.Equal(20D, Admin.Spin_Plus1.Value)
         Assert.Equal(20D, Admin.Spin_Minus1.Value)
