@@ -79,14 +79,13 @@ Partial Public Class Frm_Admin
         Spin_Tab2.Value = Tab2
         Lab_Tab1.Text = Tab1
 
-        ' Q_Options slots: 1 add, 2 multiply, 3 divide, 4 single table, 5 table range, 6 subtract.
-        Chk_Plus.Checked = Q_Options(1)
-        Chk_Minus.Checked = Q_Options(6)
-        Chk_Multiply.Checked = Q_Options(2)
-        Chk_Divide.Checked = Q_Options(3)
+        Chk_Plus.Checked = Q_Options(Q_Plus)
+        Chk_Minus.Checked = Q_Options(Q_Minus)
+        Chk_Multiply.Checked = Q_Options(Q_Multiply)
+        Chk_Divide.Checked = Q_Options(Q_Divide)
 
-        Chk_TableOne.Checked = Q_Options(4)
-        Chk_TableAll.Checked = Q_Options(5)
+        Chk_TableOne.Checked = Q_Options(Q_TableOne)
+        Chk_TableAll.Checked = Q_Options(Q_TableAll)
 
         Select Case SoundFlag
             Case False
@@ -199,15 +198,15 @@ Partial Public Class Frm_Admin
         Tab1 = Spin_Tab1.Value
         Tab2 = Spin_Tab2.Value
 
-        Q_Options(1) = Chk_Plus.Checked
-        Q_Options(6) = Chk_Minus.Checked
-        Q_Options(2) = Chk_Multiply.Checked
-        Q_Options(3) = Chk_Divide.Checked
-        Q_Options(4) = Chk_TableOne.Checked
-        Q_Options(5) = Chk_TableAll.Checked
+        Q_Options(Q_Plus) = Chk_Plus.Checked
+        Q_Options(Q_Minus) = Chk_Minus.Checked
+        Q_Options(Q_Multiply) = Chk_Multiply.Checked
+        Q_Options(Q_Divide) = Chk_Divide.Checked
+        Q_Options(Q_TableOne) = Chk_TableOne.Checked
+        Q_Options(Q_TableAll) = Chk_TableAll.Checked
 
         ' If no test is ticked, Add is switched on so at least one test always applies.
-        If Not Q_Options(1) And Not Q_Options(6) And Not Q_Options(2) And Not Q_Options(3) And Not Q_Options(4) And Not Q_Options(5) Then Q_Options(1) = True
+        If Not Q_Options(Q_Plus) And Not Q_Options(Q_Minus) And Not Q_Options(Q_Multiply) And Not Q_Options(Q_Divide) And Not Q_Options(Q_TableOne) And Not Q_Options(Q_TableAll) Then Q_Options(Q_Plus) = True
 
         User.UserInfoPut()
 

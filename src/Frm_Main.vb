@@ -9,7 +9,7 @@ Public Class Frm_Main
     ''' One row per question type 1 to 6 (row 0 unused), each holding up to 9 recently solved
     ''' question texts that Next_Sum will not ask again.
     ''' </summary>
-    Dim CorrectQList(6, 9) As String
+    Dim CorrectQList(Q_Max, 9) As String
     Dim StarMidLeft, StarMidTop As Short
     '-----------------------------------------------------------------------------------------------
 
@@ -46,7 +46,7 @@ Public Class Frm_Main
         ' or this never ends.
         Do
             Q_Type += CShort(1)
-            If Q_Type > 6 Then Q_Type = 1
+            If Q_Type > Q_Max Then Q_Type = Q_Min
         Loop Until Q_Options(Q_Type) = True
 
         Txt_Answer.Text = ""
@@ -56,12 +56,12 @@ Public Class Frm_Main
         Do
             Got_Answer = False
             Select Case Q_Type
-                Case 1 : Next_Plus()
-                Case 6 : Next_Minus()
-                Case 2 : Next_Multiply()
-                Case 3 : Next_Divide()
-                Case 4 : Next_Table()
-                Case 5 : Next_Tables()
+                Case Q_Plus : Next_Plus()
+                Case Q_Minus : Next_Minus()
+                Case Q_Multiply : Next_Multiply()
+                Case Q_Divide : Next_Divide()
+                Case Q_TableOne : Next_Table()
+                Case Q_TableAll : Next_Tables()
             End Select
             ' A zero answer (e.g. 5 - 5) is redrawn, leaving 0 free for Check_Answer to treat as
             ' blank input.

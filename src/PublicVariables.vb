@@ -28,7 +28,7 @@ Module PublicVariables
     Public Q_Number As Int16                'Question Number
     Public Q_Type As Int16                 'The type of question, plus, minus, multiply, times tables etc.
     'Although ordinary If tests would be better, it is easier here to test boolean using case, hence 0 and 1 
-    Public Q_Options(6) As Boolean     '0 = yes, 1 = no regarding the questypes
+    Public Q_Options(Q_Max) As Boolean     '0 = yes, 1 = no regarding the questypes
     ''' <summary>
     ''' Q_Min to Q_Max is the valid range of Q_Type. Slot 0 of Q_Names and Q_Options lets both be
     ''' indexed straight by Q_Type.
@@ -45,8 +45,7 @@ Module PublicVariables
     Public Const Q_TableAll As Short = 5
     Public Const Q_Minus As Short = 6 'The type of question, plus, times tables etc.
     ''' <summary>
-    ''' Raising this needs a new Q_Names entry, padded to 10 characters like the rest, and a larger
-    ''' Q_Options.
+    ''' Raising this needs a new Q_Names entry, padded to 10 characters like the rest.
     ''' </summary>
     Public Const Q_Max As Short = 6     'Max number of options
 

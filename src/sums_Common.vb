@@ -19,13 +19,13 @@ Module sums_Common
         C_INIputgetK("put", "Div2", Div2, "")
         C_INIputgetK("put", "Tab1", Tab1, "")
         C_INIputgetK("put", "Tab2", Tab2, "")
-        C_INIputgetK("put", "Plus", Q_Options(1), "True")
-        C_INIputgetK("put", "Minus", Q_Options(6), "false")
-        C_INIputgetK("put", "Multiply", Q_Options(2), "false")
-        C_INIputgetK("put", "Divide", Q_Options(3), "false")
+        C_INIputgetK("put", "Plus", Q_Options(Q_Plus), "True")
+        C_INIputgetK("put", "Minus", Q_Options(Q_Minus), "false")
+        C_INIputgetK("put", "Multiply", Q_Options(Q_Multiply), "false")
+        C_INIputgetK("put", "Divide", Q_Options(Q_Divide), "false")
 
-        C_INIputgetK("put", "TableOne", Q_Options(4), "false")
-        C_INIputgetK("put", "TableAll", Q_Options(5), "false")
+        C_INIputgetK("put", "TableOne", Q_Options(Q_TableOne), "false")
+        C_INIputgetK("put", "TableAll", Q_Options(Q_TableAll), "false")
 
     End Sub
     '
@@ -48,13 +48,13 @@ Module sums_Common
         C_INIputgetK("get", "Tab1", Tab1, "2")
         C_INIputgetK("get", "Tab2", Tab2, "2")
 
-        C_INIputgetK("get", "Plus", Q_Options(1), "True")
-        C_INIputgetK("get", "Minus", Q_Options(6), "false")
-        C_INIputgetK("get", "Multiply", Q_Options(2), "false")
-        C_INIputgetK("get", "Divide", Q_Options(3), "false")
+        C_INIputgetK("get", "Plus", Q_Options(Q_Plus), "True")
+        C_INIputgetK("get", "Minus", Q_Options(Q_Minus), "false")
+        C_INIputgetK("get", "Multiply", Q_Options(Q_Multiply), "false")
+        C_INIputgetK("get", "Divide", Q_Options(Q_Divide), "false")
 
-        C_INIputgetK("get", "TableOne", Q_Options(4), "false")
-        C_INIputgetK("get", "TableAll", Q_Options(5), "false")
+        C_INIputgetK("get", "TableOne", Q_Options(Q_TableOne), "false")
+        C_INIputgetK("get", "TableAll", Q_Options(Q_TableAll), "false")
 
     End Sub
     Public Sub Sound(ByVal Wav As String)
