@@ -44,7 +44,7 @@ Public Class Frm_Users
     '=========================================================================================
     Private Sub PicBut_Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles But_Add.Click
         Dim OldOne As String = UserName
-        GetInput.Initialise(Me, "Enter new name", 12, 2, True, "")
+        GetInput.Initialise(Me, "Enter new name", 12, Q_Alpha, True, "")
         Launch_SubForm(Me, GetInput)
         If Q_Answer = "" Then Exit Sub
         ' Normalises case so "jOHN" becomes "John". The reserved-name and duplicate checks below

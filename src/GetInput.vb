@@ -39,11 +39,11 @@ Public Class GetInput
             'Set up the rules label
             Lab_Rules.Text = "Up to" & Str(MaxLen)
             Select Case Rule
-                Case 1
+                Case Q_Numeric
                     Lab_Rules.Text = Lab_Rules.Text & " numbers"
-                Case 2
+                Case Q_Alpha
                     Lab_Rules.Text = Lab_Rules.Text & " letters"
-                Case 3, 4
+                Case Q_AlphaNum, Q_Password
                     Lab_Rules.Text = Lab_Rules.Text & " letters and numbers"
 
             End Select
@@ -70,13 +70,13 @@ Public Class GetInput
 
         End If
         Select Case Rule
-            Case 1                                      'only numbers allowed
+            Case Q_Numeric                              'only numbers allowed
                 ' IsNumber also accepts numeric symbols such as fractions, which IsLetterOrDigit
-                ' in rules 3 and 4 refuses.
+                ' in Q_AlphaNum and Q_Password refuses.
                 If Char.IsNumber(e.KeyChar) Then Exit Sub
-            Case 2
+            Case Q_Alpha
                 If Char.IsLetter(e.KeyChar) Then Exit Sub  'only letters allowed
-            Case 3, 4
+            Case Q_AlphaNum, Q_Password
                 If Char.IsLetterOrDigit(e.KeyChar) Then Exit Sub 'Allows numbers and letters
         End Select
         e.Handled = True    'only valid keys passed
@@ -85,9 +85,9 @@ Public Class GetInput
     'ok pressed
     Private Sub But_OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles But_OK.Click
         
-        ' Only Rule 4 lowercases, so its callers can compare without case. An empty box returns ""
-        ' here, the same value Cancel gives.
-        If Rule = 4 Then Q_Answer = LCase(Txt_Answer.Text) Else Q_Answer = Txt_Answer.Text
+        ' Only Q_Password lowercases, so its callers can compare without case. An empty box
+        ' returns "" here, the same value Cancel gives.
+        If Rule = Q_Password Then Q_Answer = LCase(Txt_Answer.Text) Else Q_Answer = Txt_Answer.Text
         Me.Close()
 
     End Sub

@@ -80,7 +80,7 @@ Public Class UserClass
     '
     Private Function AskPass(ByVal User As String, _
     ByVal Mess As String, ByVal Title As String) As Boolean
-        GetInput.Initialise(Caller, Mess, 12, 4, True, Title)
+        GetInput.Initialise(Caller, Mess, 12, Q_Password, True, Title)
         Launch_SubForm(Caller, GetInput)
         If Q_Answer = "" Then Return False
         Return True
