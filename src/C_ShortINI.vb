@@ -27,11 +27,11 @@ e = "test" : s = "test"
 If C_INIgetSK(e,s,"")<> TimeNow then C_Abort ("Cannot write to " & INI_File)
 s = "Main" : e = "INI vsn"
 Dim vsn As Double = C_INIgetSK(s,e,"0")
-' Any version other than 1 deletes the settings file, including the test entry just written, and
-' starts it afresh.
-If vsn <> 1 Then
+' Any version other than INIversion deletes the settings file, including the test entry just
+' written, and starts it afresh.
+If vsn <> INIversion Then
    C_File_Delete(INI_File)
-   s="Main" : e = "INI vsn" : C_INIputSK(s, e, 1)
+   s="Main" : e = "INI vsn" : C_INIputSK(s, e, INIversion)
 End If
 end sub
 '** Form parms (same file)**

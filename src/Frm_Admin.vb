@@ -295,7 +295,7 @@ Partial Public Class Frm_Admin
     Private Sub But_ChangePassword_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         If User.AdminMode Then
-            User.NewPass("Admin")
+            User.NewPass(AdminUser)
         Else
             User.ChangePass(UserName)
         End If

@@ -4,8 +4,7 @@ Public Class Frm_Startup
 #Region "Form, Button Actions"
 
     Private Sub Form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Const Vsn As String = "  Vsn 2.5"
-        C_ShortINI.MsgBoxTitle = "Sums" : Me.Text = C_ShortINI.MsgBoxTitle & Vsn
+        C_ShortINI.MsgBoxTitle = "Sums" : Me.Text = C_ShortINI.MsgBoxTitle & Version
         C_CreateMyINIfolder()
         ' MsgBoxTitle is set first because it is the key for the saved position, and the same key
         ' is used when saving in FormClosing.
@@ -18,9 +17,9 @@ Public Class Frm_Startup
         Me.Lab_UserName.Text = "Are you " & Common.UserName & " ?"
     End Sub
     Sub D_InfoDisplay(ByVal UserName As String, Optional ByVal Info As String = "") ' add optional Info parameter
-        ' The info box appears only for the user named "Vbug".
-        If UserName = "Vbug" Then
-            MsgBox("MyINIfolder=" & C_ShortINI.INI_File & " vsn " & 1 & vbCr & _
+        ' The info box appears only for DebugUser.
+        If UserName = DebugUser Then
+            MsgBox("MyINIfolder=" & C_ShortINI.INI_File & " vsn " & INIversion & vbCr & _
             "History=" & HistoryStuff.H_INI & vbCr & _
                     Info, vbInformation, C_ShortINI.MsgBoxTitle & " " & UserName)
         End If
@@ -49,13 +48,13 @@ Public Class Frm_Startup
 
     Private Sub But_Menu_About_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicBut_Menu_About.Click
         ' InfoID must be set before Frm_Help is launched.
-        Common.InfoID = "[About]"
+        Common.InfoID = HelpAbout
         Frm_Help.Caller(Me)
         Common.Launch_SubForm(Me, Frm_Help)
     End Sub
 
     Private Sub UserGuide_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicBut_UserGuide.Click
-        Common.InfoID = "[Rules]"
+        Common.InfoID = HelpRules
         Frm_Help.Caller(Me)
         Common.Launch_SubForm(Me, Frm_Help)
     End Sub

@@ -51,7 +51,7 @@ Public Class Frm_Users
         ' compare this form, so "admin" is caught as "Admin".
         UserName = UCase(Mid(Q_Answer, 1, 1)) & LCase(Mid(Q_Answer, 2))
         Select Case UserName
-            Case "Nobody", "Admin", "Administrator"
+            Case Nobody, AdminUser, "Administrator"
                 MsgBox("This is a reserved name", MsgBoxStyle.Information, "NewUser")
                 UserName = OldOne : Exit Sub
         End Select
@@ -108,7 +108,7 @@ Public Class Frm_Users
     End Sub
     '=========================================================================================
     Private Sub But_ResetAdminPass_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles But_ResetAdminPass.Click
-        User.ChangePass("Admin")
+        User.ChangePass(AdminUser)
     End Sub
     '=========================================================================================
     Private Sub But_Exit_Quit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles But_ExitU.Click, But_ExitA.Click

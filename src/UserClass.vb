@@ -42,7 +42,7 @@ Public Class UserClass
     End Function
     '
     Public Function PassOK(ByVal User As String) As Boolean
-        If User = "Nobody" Then Return True
+        If User = Nobody Then Return True
         GetPass(User)
         If Passwd = "" Then
             Return Corrupt(User)
@@ -88,11 +88,11 @@ Public Class UserClass
     '
     Private Sub GetPass(ByVal User As String)
         Passwd = Crypt(C_INIgetSK(User, "Dat", ""))
-        If User = "Admin" AndAlso Passwd = "" Then Passwd = "admin"
+        If User = AdminUser AndAlso Passwd = "" Then Passwd = "admin"
     End Sub
     '
     Private Sub PutPass(ByVal User As String, ByVal Passwd As String)
-        If User = "Nobody" Then Exit Sub
+        If User = Nobody Then Exit Sub
         C_INIputSK(User, "Dat", Crypt(Passwd))
     End Sub
     '
@@ -123,7 +123,7 @@ Public Class UserClass
     End Sub
     '
     Public Sub LastUserGet()
-        UserName = C_INIgetSK("Users", "Last", "Nobody")
+        UserName = C_INIgetSK("Users", "Last", Nobody)
     End Sub
 
     Public Sub LastUserPut()
@@ -143,16 +143,16 @@ Public Class UserClass
     End Sub
     '
     Public Function UserNoneMsg(Optional ByVal Message As String = "") As Boolean
-        If UserName = "Nobody" Then
+        If UserName = Nobody Then
             MsgBox("User name is set to 'Nobody'." & vbCr & _
             "No information will be saved." & vbCr & Message, _
              MsgBoxStyle.Exclamation, MsgBoxTitle & " Warning")
         End If
-        Return UserName = "Nobody"
+        Return UserName = Nobody
     End Function
     '
     Public Function UserNone() As Boolean
-        Return UserName = "Nobody"
+        Return UserName = Nobody
     End Function
 
     Public Sub UserInfoPut()
@@ -205,7 +205,7 @@ Public Class UserClass
     '
     Public Function AdminModeOn() As Boolean
         If AdminModeV Then Return True
-        AdminModeV = PassOK("Admin")
+        AdminModeV = PassOK(AdminUser)
         Return AdminModeV
     End Function
     '
