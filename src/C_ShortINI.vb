@@ -44,7 +44,7 @@ End Sub
 Public Sub C_INIputFormPosn(ByRef FormAd As Form, ByRef FormID As String) 
 ' Positions go to FormLocation.INI, not the settings file, so the version reset leaves them
 ' intact.
-Dim I As Int16 = PutINI("Form Position",FormID,FormAd.Location.X & " " & FormAd.Location.Y ,MyLocINI)
+PutINI("Form Position",FormID,FormAd.Location.X & " " & FormAd.Location.Y ,MyLocINI)
 End Sub
 Public Sub C_INIputgetK (PutGet As String,Key As String, ByRef Data As String, Optional DefaultVal As String="")
 Select Case PutGet

@@ -14,10 +14,7 @@ Public Class Frm_Main
     '-----------------------------------------------------------------------------------------------
 
     Private Sub Form_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim MySelf As Form
-
-        MySelf = Me
-        C_INIgetFormPosn(MySelf, MsgBoxTitle)
+        C_INIgetFormPosn(Me, MsgBoxTitle)
         Me.Text = "Sums for " & UserName
 
         User.UserInfoGet()
@@ -45,7 +42,7 @@ Public Class Frm_Main
         ' Cycles Q_Type 1 to 6, skipping disabled types; at least one Q_Options entry must be True
         ' or this never ends.
         Do
-            Q_Type += CShort(1)
+            Q_Type += 1S
             If Q_Type > Q_Max Then Q_Type = Q_Min
         Loop Until Q_Options(Q_Type) = True
 
@@ -85,45 +82,37 @@ Public Class Frm_Main
      '-----------------------------------------------------------------------------------------------
 
     Public Sub Next_Plus()
-        Dim N1 As Short = 1 : Dim N2 As Short = CShort(Plus1) : Dim N3 As Short = C_Random(N1, N2)
-        Plus1 = CUShort(N2) : Num1 = CUShort(N3)
+        Num1 = CUShort(C_Random(1, CShort(Plus1)))
         MathSign = " +"
-        N1 = CShort(Plus2) : N2 = 1 : Dim N As Short = C_Random(N2, N1)
-        Plus2 = CUShort(N1) : Num2 = CUShort(N)
-        RequiredAnswer = CUShort(Num1 + Num2)
+        Num2 = CUShort(C_Random(1, CShort(Plus2)))
+        RequiredAnswer = Num1 + Num2
     End Sub
      '-----------------------------------------------------------------------------------------------
 
     Public Sub Next_Minus()
-        Dim N1 As Short = 1 : Dim N2 As Short = CShort(Minus1) : Dim N3 As Short = C_Random(N1, N2)
-        Minus1 = CUShort(N2) : Num1 = CUShort(N3)
+        Num1 = CUShort(C_Random(1, CShort(Minus1)))
         MathSign = " -"
         ' Num1 is the upper bound for the second number, so the difference is not negative.
-        N1 = 1 : N2 = CShort(Num1) : Dim N As Short = C_Random(N1, N2)
-        Num1 = CUShort(N2) : Num2 = CUShort(N)
-        RequiredAnswer = CUShort(Num1 - Num2)
+        Num2 = CUShort(C_Random(1, CShort(Num1)))
+        RequiredAnswer = Num1 - Num2
     End Sub
      '-----------------------------------------------------------------------------------------------
 
     Public Sub Next_Multiply()
-        Dim N1 As Short = 2 : Dim N2 As Short = CShort(Mult1) : Dim N As Short = C_Random(N1, N2)
-        Mult1 = CUShort(N2) : Num1 = CUShort(N)
-        N1 = 2 : N2 = CShort(Mult2) : N = C_Random(N1, N2)
-        Mult2 = CUShort(N2) : Num2 = CUShort(N)
+        Num1 = CUShort(C_Random(2, CShort(Mult1)))
+        Num2 = CUShort(C_Random(2, CShort(Mult2)))
         MathSign = " X"
-        RequiredAnswer = CUShort(Num1 * Num2)
+        RequiredAnswer = Num1 * Num2
     End Sub
      '-----------------------------------------------------------------------------------------------
 
     Public Sub Next_Divide()
-        Dim N1 As Short = CShort(Div1) : Dim N2 As Short = CShort(Div2) : Dim N As Short = C_Random(N1, N2)
-        Div2 = CUShort(N2) : Div1 = CUShort(N1) : Dim Ans1 As UShort = CUShort(N)
-        N1 = 2 : N2 = 12 : Dim Ans2 As UShort = CUShort(C_Random(N1, N2))
+        Dim Ans1 As UShort = CUShort(C_Random(CShort(Div1), CShort(Div2)))
+        Dim Ans2 As UShort = CUShort(C_Random(2, 12))
         ' The dividend is built as a product so division is exact, e.g. 4 x 7 = 28, asked as 28 /
         ' 7 or 28 / 4.
-        Num1 = CUShort(Ans1 * Ans2)
-        N1 = 0 : N2 = 1
-        Select Case C_Random(N1, N2)
+        Num1 = Ans1 * Ans2
+        Select Case C_Random(0, 1)
             Case 0 : Num2 = Ans1
             Case 1 : Num2 = Ans2
         End Select
@@ -133,19 +122,18 @@ Public Class Frm_Main
     '-----------------------------------------------------------------------------------------------
 
     Public Sub Next_Table()
-        Dim N1 As Short = 1 : Dim N2 As Short = 12 : Num1 = CUShort(C_Random(N1, N2))
-        Num2 = CUShort(Tab1)
+        Num1 = CUShort(C_Random(1, 12))
+        Num2 = Tab1
         MathSign = " X"
-        RequiredAnswer = CUShort(Num1 * Num2)
+        RequiredAnswer = Num1 * Num2
     End Sub
     '-----------------------------------------------------------------------------------------------
 
     Public Sub Next_Tables()
-        Dim N1 As Short = 1 : Dim N2 As Short = 12 : Num1 = CUShort(C_Random(N1, N2))
-        N1 = CShort(Tab1) : N2 = CShort(Tab2) : Dim N As Short = C_Random(N1, N2)
-        Tab2 = CUShort(N2) : Tab1 = CUShort(N1) : Num2 = CUShort(N)
+        Num1 = CUShort(C_Random(1, 12))
+        Num2 = CUShort(C_Random(CShort(Tab1), CShort(Tab2)))
         MathSign = " X"
-        RequiredAnswer = CUShort(Num1 * Num2)
+        RequiredAnswer = Num1 * Num2
     End Sub
     '-----------------------------------------------------------------------------------------------
 
@@ -161,7 +149,7 @@ Public Class Frm_Main
             ' RequiredAnswer is never 0, so the Case 0 branch below only catches blank or
             ' non-numeric entries.
             Case RequiredAnswer
-                Correct += CShort(1)
+                Correct += 1S
                 Pic_TickCross.Image = My.Resources.GreenTick
                 Sound("yes")
                 HistYesNo = "  Correct"
@@ -186,13 +174,13 @@ Public Class Frm_Main
                 Star(-1)
         End Select
 
-        NoOfTries += CShort(1)
+        NoOfTries += 1S
         ' Must run before Next_Sum, which overwrites the question and answer box.
         Lab_QuestionOld.Text = Lab_Question.Text
         Lab_AnswerOld.Text = Txt_Answer.Text
         Txt_Answer.Text = ""
         ' Counts every try, so the score is correct answers out of attempts, not out of questions.
-        Q_Number += CShort(1)
+        Q_Number += 1S
         History_Put()
         Lab_Score.Text = "Score:" & Str(Correct) & " out of" & Str(Q_Number)
         Me.Refresh()
@@ -284,10 +272,7 @@ Public Class Frm_Main
     '-----------------------------------------------------------------------------------------------
 
     Private Sub Frm_Main_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Dim MySelf As Form
-
-        MySelf = Me
-        C_INIputFormPosn(MySelf, MsgBoxTitle)
+        C_INIputFormPosn(Me, MsgBoxTitle)
     End Sub
     '-----------------------------------------------------------------------------------------------
 
@@ -307,7 +292,7 @@ Public Class Frm_Main
             Case 4 : Pic_Star.Image = My.Resources.RedStar7
             Case 2 : Pic_Star.Image = My.Resources.RedStar1
         End Select
-        Me.NoOfTicks -= CShort(1)
+        Me.NoOfTicks -= 1S
         If Me.NoOfTicks = 0 Then Me.TimerStar.Enabled = False
     End Sub
     '-----------------------------------------------------------------------------------------------

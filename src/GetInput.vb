@@ -7,14 +7,14 @@ Public Class GetInput
     Private MaxLen As Short         'max length
     Private Rule As Short           'type of expected input as program understands
     ''' <summary>
-    ''' Only Initialise sets these, so it must run before the form loads, or LocateSubForm gets
+    ''' Only Initialise sets this, so it must run before the form loads, or LocateSubForm gets
     ''' Nothing.
     ''' </summary>
-    Private Myself, Cform As Form   'Need to know who called for return
+    Private Cform As Form           'Need to know who called for return
 
     Private Sub Me_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
        
-        LocateSubForm(Cform, Myself)    'So we can open close the right forms
+        LocateSubForm(Cform, Me)        'So we can open close the right forms
        
         Txt_Answer.Text = ""            'Nothing typed yet
         Txt_Answer.Focus()              'Allows us to enter text
@@ -32,7 +32,6 @@ Public Class GetInput
 
         MaxLen = MaxLength              'Get the params into local variables
         Rule = ValidationRule
-        Myself = Me                     'Sets up this form
         Cform = Caller
 
         If ShowRules Then
