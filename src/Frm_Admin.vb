@@ -104,16 +104,15 @@ Partial Public Class Frm_Admin
 
     Private Sub Build_UserList()
 
-        ' This local shadows the User module, hence the Common.User qualifier below.
-        Dim User As Int16
+        Dim I As Int16
 
         Lst_Users.Items.Clear()
-        Common.User.UserListGet()
+        User.UserListGet()
 
         If NumberOfUsers > 0 Then
-            For User = 0 To NumberOfUsers - 1
+            For I = 0 To NumberOfUsers - 1
                 ' Blank entries in NameList are skipped.
-                If Not NameList(User) = "" Then Lst_Users.Items.Add(NameList(User))
+                If Not NameList(I) = "" Then Lst_Users.Items.Add(NameList(I))
             Next
         End If
 

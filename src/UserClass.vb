@@ -96,13 +96,13 @@ Public Class UserClass
         C_INIputSK(User, "Dat", Crypt(Passwd))
     End Sub
     '
-    Private Function Crypt(ByVal User As Object) As String
-        Dim Sum As String = ""
+    Private Function Crypt(ByVal Data As Object) As String
+        Dim Result As String = ""
         Dim I As Short
-        For I = 1 To Len(User)
-            Sum &= Chr(255 - Asc(Mid$(User, I, 1)))
+        For I = 1 To Len(Data)
+            Result &= Chr(255 - Asc(Mid$(Data, I, 1)))
         Next
-        Return Sum
+        Return Result
     End Function
     '
     Private Sub MsgInfo(ByVal Mess As String)
